@@ -1,0 +1,4 @@
+Partial NotInheritable Class SplashScreen1
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,16 @@
+Option Explicit On
+Public Class gtavccheats
+
+    ''' <summary>
+    ''' OK has no designer DialogResult, so this handler sets it for ShowDialog callers.
+    ''' </summary>
+    Private Sub OK_Button_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+End Class
