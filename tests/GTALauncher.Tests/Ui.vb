@@ -54,6 +54,10 @@ Friend Module Ui
         Loop While DateTime.Now < until
     End Sub
 
+    Public Sub ClickLink(link As LinkLabel)
+        link.GetType().GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) Not f.InvokeRequired AndAlso Not f.IsDisposed)
     End Function
