@@ -58,6 +58,28 @@ Friend Module Ui
         link.GetType().GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
+    ''' <summary>
+    ''' Writes a program at each path, the first as Mono maps it and the others under their very names,
+    ''' that leaves a file when run; gives that file's path.
+    ''' </summary>
+    Public Function MarkingProgram(ParamArray paths() As String) As String
+        Dim mark = IO.Path.GetFullPath(paths(0).Replace("\", "_") & ".ran")
+        IO.File.WriteAllText(paths(0), "#!/bin/sh" & vbLf & "touch '" & mark & "'" & vbLf)
+        Process.Start("chmod", "+x '" & paths(0) & "'").WaitForExit()
+        For Each path In paths.Skip(1)
+            Process.Start("cp", "-p '" & paths(0) & "' '" & path & "'").WaitForExit()
+        Next
+        Return mark
+    End Function
+
+    Public Function Appears(path As String) As Boolean
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do Until IO.File.Exists(path) OrElse DateTime.Now > until
+            Thread.Sleep(50)
+        Loop
+        Return IO.File.Exists(path)
+    End Function
+
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) Not f.InvokeRequired AndAlso Not f.IsDisposed)
     End Function
