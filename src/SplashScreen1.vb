@@ -193,22 +193,7 @@ Partial Public NotInheritable Class SplashScreen1
             ' Without a password, unlocking happens right here. With one, the items stay disabled
             ' and the login form is shown instead.
             If My.Settings.password = Nothing Then
-
-                LockStationToolStripMenuItem.Image = My.Resources.locko
-                LockStationToolStripMenuItem.Text = "Lock Station"
-
-                LoadGTA3ToolStripMenuItem.Enabled = True
-                LaunchVCToolStripMenuItem.Enabled = True
-                SALaunchTool.Enabled = True
-                ExitToolStripMenuItem.Enabled = True
-                ExtrasToolStripMenuItem.Enabled = True
-                LinkToolStripMenuItem.Enabled = True
-                HelpToolStripMenuItem.Enabled = True
-                ConfigureToolStripMenuItem.Enabled = True
-                LaunchToolToolStripMenuItem.Enabled = True
-                NewFileswapToolStripMenuItem1.Enabled = True
-                MultiLaunchToolStripMenuItem1.Enabled = True
-                LockStationToolStripMenuItem.ToolTipText = "Lock Icons and Menus"
+                UnlockStation()
               Else
                 LoginForm3.Show()
                 ' The tray icon is hidden, so its menu cannot be opened from the tray until
@@ -234,6 +219,27 @@ Partial Public NotInheritable Class SplashScreen1
             MultiLaunchToolStripMenuItem1.Enabled = False
             LockStationToolStripMenuItem.ToolTipText = "Unlock Icons and Menus"
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Unlocks the station: LoginForm3 runs this too once the right password is given.
+    ''' </summary>
+    Friend Sub UnlockStation()
+        LockStationToolStripMenuItem.Image = My.Resources.locko
+        LockStationToolStripMenuItem.Text = "Lock Station"
+
+        LoadGTA3ToolStripMenuItem.Enabled = True
+        LaunchVCToolStripMenuItem.Enabled = True
+        SALaunchTool.Enabled = True
+        ExitToolStripMenuItem.Enabled = True
+        ExtrasToolStripMenuItem.Enabled = True
+        LinkToolStripMenuItem.Enabled = True
+        HelpToolStripMenuItem.Enabled = True
+        ConfigureToolStripMenuItem.Enabled = True
+        LaunchToolToolStripMenuItem.Enabled = True
+        NewFileswapToolStripMenuItem1.Enabled = True
+        MultiLaunchToolStripMenuItem1.Enabled = True
+        LockStationToolStripMenuItem.ToolTipText = "Lock Icons and Menus"
     End Sub
 
 #End Region
@@ -479,7 +485,7 @@ Partial Public NotInheritable Class SplashScreen1
     End Sub
 
     Private Sub GameIconsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dialog10.Show()
+        Dialog11.Show()
     End Sub
 
     Private Sub CalendarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -5,7 +5,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Each test runs on a thread of its own, so it gets fresh My.Forms default instances, starting
-''' from default settings and an empty C: folder in the working directory.
+''' from default settings in a working directory of its own, where the C:\ paths land.
 ''' </summary>
 Friend Module Ui
     Friend ReadOnly Property Forms As GTALauncher.My.MyProject.MyForms
@@ -21,12 +21,8 @@ Friend Module Ui
     End Property
 
     Public Sub Run(body As Action)
-        IO.Directory.SetCurrentDirectory(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "GTALauncher.Tests")).FullName)
+        IO.Directory.SetCurrentDirectory(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "GTALauncher.Tests", Guid.NewGuid().ToString())).FullName)
         Settings.Reset()
-        If IO.Directory.Exists("C:") Then IO.Directory.Delete("C:", True)
-        For Each literal In IO.Directory.GetFiles(".").Where(Function(name) name.Contains("C:\"))
-            IO.File.Delete(literal)
-        Next
         Dim failure As Exception = Nothing
         Dim worker As New Thread(Sub()
                                      Try
@@ -37,21 +33,24 @@ Friend Module Ui
                                          For Each open In Application.OpenForms.Cast(Of Form).ToList()
                                              If Not open.InvokeRequired Then open.Dispose()
                                          Next
+                                         ' Its tray icon goes with it, while the display is still there.
+                                         If Forms.m_SplashScreen1 IsNot Nothing Then Forms.m_SplashScreen1.Dispose()
                                      End Try
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
+        worker.IsBackground = True
         worker.Start()
         If Not worker.Join(60000) Then Throw New TimeoutException("The test's thread did not end.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Lets the forms of this thread handle their pending messages, paints among them.</summary>
-    Public Sub Pump(Optional milliseconds As Integer = 300)
-        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
-        Do
+    ''' <summary>Lets the forms of this thread handle their messages, paints among them, until the condition holds.</summary>
+    Public Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = DateTime.Now.AddSeconds(10)
+        Do Until condition() OrElse DateTime.Now > until
             Application.DoEvents()
             Thread.Sleep(10)
-        Loop While DateTime.Now < until
+        Loop
     End Sub
 
     Public Sub ClickLink(link As LinkLabel)
@@ -86,14 +85,15 @@ Friend Module Ui
 End Module
 
 ''' <summary>
-''' Answers the message boxes and input boxes that open on this thread while it lives: it notes
-''' each message and types the next answer into each input box.
+''' Answers the message boxes, input boxes and file dialogs that open on this thread while it lives:
+''' it notes each message and types the next answer into each input box or file dialog.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As Queue(Of String)
+    Private ReadOnly seen As New HashSet(Of Form)
     Private WithEvents Timer1 As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New(ParamArray answers() As String)
@@ -103,17 +103,22 @@ Public Class Dialogs
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         For Each open In Application.OpenForms.Cast(Of Form).ToList()
-            If open.InvokeRequired OrElse Not open.Modal Then Continue For
+            ' A dialog is answered on the tick after the one that first sees it, once it is up.
+            If open.InvokeRequired OrElse Not open.Modal OrElse seen.Add(open) OrElse open.Tag Is Me Then Continue For
+            open.Tag = Me
             Dim text = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim box = open.Controls.OfType(Of TextBox).FirstOrDefault()
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(open)))
+                open.DialogResult = DialogResult.OK
             ElseIf box IsNot Nothing AndAlso open.GetType() Is GetType(Form) Then
                 box.Text = answers.Dequeue()
-            Else
-                Continue For
+                open.DialogResult = DialogResult.OK
+            ElseIf open.GetType().Name = "DialogForm" Then
+                ' A file dialog: the answer goes into its file name box.
+                open.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = answers.Dequeue()
+                open.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
             End If
-            open.DialogResult = DialogResult.OK
         Next
     End Sub
 
