@@ -204,7 +204,7 @@ Public Class MainMenuTests
 
     <Fact>
     Public Sub ExitEndsTheProgram()
-        Using child = Process.Start(New ProcessStartInfo("xvfb-run", "-a mono """ & GetType(Child).Assembly.Location & """") With {.UseShellExecute = False})
+        Using child = Process.Start(New ProcessStartInfo("mono", """" & GetType(Child).Assembly.Location & """") With {.UseShellExecute = False})
             Assert.True(child.WaitForExit(60000))
             Assert.Equal(0, child.ExitCode)
         End Using
