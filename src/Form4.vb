@@ -204,7 +204,7 @@ Public Class Form4
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
 
 
-        If AboutBox1 Is Nothing Then
+        If My.Forms.m_AboutBox1 Is Nothing OrElse My.Forms.m_AboutBox1.IsDisposed Then
             AboutBox1.Show()
         End If
 

@@ -16,20 +16,20 @@ Partial Public NotInheritable Class SplashScreen1
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
             ' The message is shown before the copy, so the user sees the target folder whether or
             ' not the copy then succeeds.
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap2, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap2, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap2), True)
         End If
         ' These are separate Ifs rather than ElseIf. The alias lists never overlap, so at most one
         ' block runs. An unknown or empty answer runs none of them and shows no message.
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap2, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap2, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap2), True)
         End If
         ' San Andreas is the only game whose target is data\script rather than data. Any new alias
         ' for it must use this deeper path.
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap2, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap2, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap2), True)
         End If
     End Sub
 
@@ -40,16 +40,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap3, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap3, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap3), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap3, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap3, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap3), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap3, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap3, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap3), True)
         End If
     End Sub
 
@@ -60,16 +60,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap4, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap4, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap4), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap4, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap4, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap4), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap4, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap4, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap4), True)
         End If
     End Sub
     ''' <summary>
@@ -79,16 +79,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap5, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap5, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap5), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap5, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap5, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap5), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap5, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap5, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap5), True)
         End If
     End Sub
     ''' <summary>
@@ -98,16 +98,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap6, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap6, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap6), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap6, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap6, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap6), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap6, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap6, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap6), True)
         End If
     End Sub
     ''' <summary>
@@ -117,16 +117,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap7, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap7, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap7), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap7, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap7, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap7), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap7, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap7, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap7), True)
         End If
     End Sub
     ''' <summary>
@@ -136,16 +136,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap8, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap8, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap8), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap8, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap8, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap8), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap8, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap8, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap8), True)
         End If
     End Sub
     ''' <summary>
@@ -155,16 +155,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap9, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap9, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap9), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap9, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap9, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap9), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap9, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap9, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap9), True)
         End If
     End Sub
     ''' <summary>
@@ -175,16 +175,16 @@ Partial Public NotInheritable Class SplashScreen1
         Dim InputGame As String = InputBox("Which game is this mod for:")
         InputGame = InputGame.ToUpper
         If InputGame = "GTA3" Or InputGame = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gta3exelocation & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap10, My.Settings.gta3exelocation & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap10, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap10), True)
         End If
         If InputGame = "VICE CITY" Or InputGame = "GTAVC" Or InputGame = "VC" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtavcexeloc & "\" & "data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap10, My.Settings.gtavcexeloc & "\" & "data")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap10, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) & "\" & "data" & "\" & IO.Path.GetFileName(My.Settings.fileswap10), True)
         End If
         If InputGame = "SA" Or InputGame = "GTASA" Or InputGame = "SAN ANDREAS" Or InputGame = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " & My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap10, My.Settings.gtasaexeloc & "\" & "data" & "\" & "script")
+            MsgBox("Okay, files will be copied into " & IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap10, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) & "\" & "data" & "\" & "script" & "\" & IO.Path.GetFileName(My.Settings.fileswap10), True)
         End If
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class SplashScreen1
         Shell(My.Settings.gtavcexeloc, AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub LaunchSAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LaunchSAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SALaunchTool.Click
         Shell(My.Settings.gtasaexeloc, AppWinStyle.NormalFocus)
     End Sub
 
@@ -426,9 +426,9 @@ Partial Public NotInheritable Class SplashScreen1
     End Sub
     Private Sub ComputerStatusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComputerStatusToolStripMenuItem.Click
         ' m_Form4 is the field behind the default instance and is Nothing until that instance is
-        ' first created. Form4 is shown only in that case; once the field is set, this item does
-        ' nothing.
-        If My.Forms.m_Form4 Is Nothing Then
+        ' first created. A closed window leaves it set to a disposed form, so Form4 is shown in
+        ' either case.
+        If My.Forms.m_Form4 Is Nothing OrElse My.Forms.m_Form4.IsDisposed Then
             Form4.Show()
         End If
     End Sub
@@ -524,18 +524,17 @@ Partial Public NotInheritable Class SplashScreen1
         user_choice = user_choice.ToUpper
         ' The three sets of accepted names share no entry, so at most one copy runs per click.
         If user_choice = "GTA3" Or user_choice = "GTA 3" Then
-            MsgBox("Okay, files will be copied into " + My.Settings.gta3exelocation + "\data")
-            ' This overload of CopyFile does not overwrite. If the target already exists, it
-            ' throws an IOException.
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap1, My.Settings.gta3exelocation + "\data")
+            MsgBox("Okay, files will be copied into " + IO.Path.GetDirectoryName(My.Settings.gta3exelocation) + "\data")
+            ' The file keeps its name and replaces the one of that name in the game's data folder.
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap1, IO.Path.GetDirectoryName(My.Settings.gta3exelocation) + "\data\" + IO.Path.GetFileName(My.Settings.fileswap1), True)
         End If
         If user_choice = "VICE CITY" Or user_choice = "GTAVC" Or user_choice = "VC" Then
-            MsgBox("Okay, files will be copied into " + My.Settings.gtavcexeloc + "\data")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap1, My.Settings.gtavcexeloc + "\data")
+            MsgBox("Okay, files will be copied into " + IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) + "\data")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap1, IO.Path.GetDirectoryName(My.Settings.gtavcexeloc) + "\data\" + IO.Path.GetFileName(My.Settings.fileswap1), True)
         End If
         If user_choice = "SA" Or user_choice = "GTASA" Or user_choice = "SAN ANDREAS" Or user_choice = "SAN AN" Then
-            MsgBox("Okay, files will be copied into " + My.Settings.gtasaexeloc + "\data\script")
-            My.Computer.FileSystem.CopyFile(My.Settings.fileswap1, My.Settings.gtasaexeloc + "\data\script")
+            MsgBox("Okay, files will be copied into " + IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) + "\data\script")
+            My.Computer.FileSystem.CopyFile(My.Settings.fileswap1, IO.Path.GetDirectoryName(My.Settings.gtasaexeloc) + "\data\script\" + IO.Path.GetFileName(My.Settings.fileswap1), True)
         End If
     End Sub
 

@@ -165,73 +165,69 @@ Public Class gamestatus
         '''''''''''''''''''''''''VICE CITY
 
 
-        gta3exe = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtavc\gta-vc.exe")
-        gta3installed = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\Grand Theft Auto Vice City\gta-vc.exe")
-        Dim vcexe As Boolean
-        Dim vcinstalled As Boolean
+        Dim vcexe As Boolean = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtavc\gta-vc.exe")
+        Dim vcinstalled As Boolean = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\Grand Theft Auto Vice City\gta-vc.exe")
 
         If vcinstalled = True Then
-            gta3installedlabel.Text = "Yes"
+            vcinstalledlabel.Text = "Yes"
         Else
-            gta3installedlabel.Text = "No"
+            vcinstalledlabel.Text = "No"
         End If
 
-        If gta3installedlabel.Text = "Yes" Then
-            gta3installedlabel.ForeColor = Color.Green
+        If vcinstalledlabel.Text = "Yes" Then
+            vcinstalledlabel.ForeColor = Color.Green
         End If
 
-        If gta3installedlabel.Text = "No" Then
-            gta3installedlabel.ForeColor = Color.Red
+        If vcinstalledlabel.Text = "No" Then
+            vcinstalledlabel.ForeColor = Color.Red
         End If
 
         If vcexe = True Then
-            gta3launchconfig.Text = "Yes"
+            vcconfiglabel.Text = "Yes"
         Else
-            gta3launchconfig.Text = "No"
+            vcconfiglabel.Text = "No"
         End If
 
-        If gta3launchconfig.Text = "Yes" Then
-            gta3launchconfig.ForeColor = Color.Green
+        If vcconfiglabel.Text = "Yes" Then
+            vcconfiglabel.ForeColor = Color.Green
         End If
 
-        If gta3launchconfig.Text = "No" Then
-            gta3launchconfig.ForeColor = Color.Red
+        If vcconfiglabel.Text = "No" Then
+            vcconfiglabel.ForeColor = Color.Red
         End If
 
         '''''''''''''''''''''SAN ANDREAS
 
 
-        gta3exe = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtasa\gta_sa.exe")
-        gta3installed = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\GTA San Andreas\gta_sa.exe")
-        Dim saexe As Boolean
-        Dim sainstalled As Boolean
+        Dim saexe As Boolean = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtasa\gta_sa.exe")
+        Dim sainstalled As Boolean = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\GTA San Andreas\gta_sa.exe")
 
         If sainstalled = True Then
-            gta3installedlabel.Text = "Yes"
+            sainstalledlabel.Text = "Yes"
         Else
-            gta3installedlabel.Text = "No"
+            sainstalledlabel.Text = "No"
         End If
 
-        If gta3installedlabel.Text = "Yes" Then
-            gta3installedlabel.ForeColor = Color.Green
+        If sainstalledlabel.Text = "Yes" Then
+            sainstalledlabel.ForeColor = Color.Green
         End If
 
-        If gta3installedlabel.Text = "No" Then
-            gta3installedlabel.ForeColor = Color.Red
+        If sainstalledlabel.Text = "No" Then
+            sainstalledlabel.ForeColor = Color.Red
         End If
 
         If saexe = True Then
-            gta3launchconfig.Text = "Yes"
+            saconfiglabel.Text = "Yes"
         Else
-            gta3launchconfig.Text = "No"
+            saconfiglabel.Text = "No"
         End If
 
-        If gta3launchconfig.Text = "Yes" Then
-            gta3launchconfig.ForeColor = Color.Green
+        If saconfiglabel.Text = "Yes" Then
+            saconfiglabel.ForeColor = Color.Green
         End If
 
-        If gta3launchconfig.Text = "No" Then
-            gta3launchconfig.ForeColor = Color.Red
+        If saconfiglabel.Text = "No" Then
+            saconfiglabel.ForeColor = Color.Red
         End If
 
     End Sub
@@ -277,78 +273,74 @@ Public Class gamestatus
         '''''''''''''''''''''''''VICE CITY
 
 
-        gta3exe = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtavc\gta-vc.exe")
-        gta3installed = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\Grand Theft Auto Vice City\gta-vc.exe")
-        Dim vcexe As Boolean
-        Dim vcinstalled As Boolean
+        Dim vcexe As Boolean = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtavc\gta-vc.exe")
+        Dim vcinstalled As Boolean = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\Grand Theft Auto Vice City\gta-vc.exe")
 
         If vcinstalled = True Then
-            gta3installedlabel.Text = "Yes"
+            vcinstalledlabel.Text = "Yes"
         Else
-            gta3installedlabel.Text = "No"
+            vcinstalledlabel.Text = "No"
         End If
 
-        If gta3installedlabel.Text = "Yes" Then
-            gta3installedlabel.ForeColor = Color.Green
+        If vcinstalledlabel.Text = "Yes" Then
+            vcinstalledlabel.ForeColor = Color.Green
         End If
 
-        If gta3installedlabel.Text = "No" Then
-            gta3installedlabel.ForeColor = Color.Red
+        If vcinstalledlabel.Text = "No" Then
+            vcinstalledlabel.ForeColor = Color.Red
         End If
 
         If vcexe = True Then
-            gta3launchconfig.Text = "Yes"
+            vcconfiglabel.Text = "Yes"
         Else
-            gta3launchconfig.Text = "No"
+            vcconfiglabel.Text = "No"
         End If
 
-        If gta3launchconfig.Text = "Yes" Then
-            gta3launchconfig.ForeColor = Color.Green
+        If vcconfiglabel.Text = "Yes" Then
+            vcconfiglabel.ForeColor = Color.Green
         End If
 
-        If gta3launchconfig.Text = "No" Then
-            gta3launchconfig.ForeColor = Color.Red
+        If vcconfiglabel.Text = "No" Then
+            vcconfiglabel.ForeColor = Color.Red
         End If
 
         '''''''''''''''''''''SAN ANDREAS
 
-        gta3exe = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtasa\gta_sa.exe")
-        gta3installed = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\GTA San Andreas\gta_sa.exe")
-        Dim saexe As Boolean
-        Dim sainstalled As Boolean
+        Dim saexe As Boolean = My.Computer.FileSystem.FileExists("C:\GTALauncher\exe's\gtasa\gta_sa.exe")
+        Dim sainstalled As Boolean = My.Computer.FileSystem.FileExists("C:\Program Files\Rockstar Games\GTA San Andreas\gta_sa.exe")
 
         If sainstalled = True Then
-            gta3installedlabel.Text = "Yes"
+            sainstalledlabel.Text = "Yes"
         Else
-            gta3installedlabel.Text = "No"
+            sainstalledlabel.Text = "No"
         End If
 
-        If gta3installedlabel.Text = "Yes" Then
-            gta3installedlabel.ForeColor = Color.Green
+        If sainstalledlabel.Text = "Yes" Then
+            sainstalledlabel.ForeColor = Color.Green
         End If
 
-        If gta3installedlabel.Text = "No" Then
-            gta3installedlabel.ForeColor = Color.Red
+        If sainstalledlabel.Text = "No" Then
+            sainstalledlabel.ForeColor = Color.Red
         End If
 
         If saexe = True Then
-            gta3launchconfig.Text = "Yes"
+            saconfiglabel.Text = "Yes"
         Else
-            gta3launchconfig.Text = "No"
+            saconfiglabel.Text = "No"
         End If
 
-        If gta3launchconfig.Text = "Yes" Then
-            gta3launchconfig.ForeColor = Color.Green
+        If saconfiglabel.Text = "Yes" Then
+            saconfiglabel.ForeColor = Color.Green
         End If
 
-        If gta3launchconfig.Text = "No" Then
-            gta3launchconfig.ForeColor = Color.Red
+        If saconfiglabel.Text = "No" Then
+            saconfiglabel.ForeColor = Color.Red
         End If
     End Sub
 
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        If AboutBox1 Is Nothing Then
+        If My.Forms.m_AboutBox1 Is Nothing OrElse My.Forms.m_AboutBox1.IsDisposed Then
             AboutBox1.Show()
         End If
     End Sub
