@@ -43,6 +43,16 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub LaunchSanAndreasRunsTheConfiguredPath()
+        Ui.Run(Sub()
+                   Ui.Settings.gtasaexeloc = IO.Path.GetFullPath("gta_sa.sh")
+                   Dim mark = Ui.MarkingProgram(Ui.Settings.gtasaexeloc)
+                   Ui.Forms.SplashScreen1.SALaunchTool.PerformClick()
+                   Assert.True(Ui.Appears(mark))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MultiLaunch1RunsItsProgram()
         Ui.Run(Sub()
                    Ui.Settings.multilaunch1 = IO.Path.GetFullPath("editor.sh")
@@ -89,6 +99,23 @@ Public Class MainMenuTests
                    Assert.True(menu.ExtrasToolStripMenuItem.Enabled)
                    Assert.Equal("Lock Station", menu.LockStationToolStripMenuItem.Text)
                    Assert.True(menu.NotifyIcon1.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheRightPasswordAtStartShowsTheTrayIcon()
+        Ui.Run(Sub()
+                   Ui.Settings.password = "secret"
+                   Dim menu = Ui.Forms.SplashScreen1
+                   menu.NotifyIcon1.Visible = False
+                   Ui.Forms.LoginForm1.Show()
+                   Ui.Forms.LoginForm1.Cancel.PerformClick()
+                   Assert.False(menu.NotifyIcon1.Visible)
+                   Ui.Forms.LoginForm1.Show()
+                   Ui.Forms.LoginForm1.PasswordTextBox.Text = "secret"
+                   Ui.Forms.LoginForm1.OK.PerformClick()
+                   Assert.True(menu.NotifyIcon1.Visible)
+                   Assert.Null(Ui.OpenForm(Of GTALauncher.LoginForm1)())
                End Sub)
     End Sub
 

@@ -64,12 +64,17 @@ Friend Module Ui
     Public Function MarkingProgram(ParamArray paths() As String) As String
         Dim mark = IO.Path.GetFullPath(paths(0).Replace("\", "_") & ".ran")
         IO.File.WriteAllText(paths(0), "#!/bin/sh" & vbLf & "touch '" & mark & "'" & vbLf)
-        Process.Start("chmod", "+x '" & paths(0) & "'").WaitForExit()
+        Process.Start("chmod", "+x """ & paths(0) & """").WaitForExit()
         For Each path In paths.Skip(1)
-            Process.Start("cp", "-p '" & paths(0) & "' '" & path & "'").WaitForExit()
+            Process.Start("cp", "-p """ & paths(0) & """ """ & path & """").WaitForExit()
         Next
         Return mark
     End Function
+
+    ''' <summary>Puts an empty file in the working directory under the path's very name, as Mono looks a C:\ path up.</summary>
+    Public Sub PlaceUnderItsVeryName(path As String)
+        Process.Start("touch", """" & path & """").WaitForExit()
+    End Sub
 
     Public Function Appears(path As String) As Boolean
         Dim until = DateTime.Now.AddSeconds(10)
