@@ -4,8 +4,8 @@ Public Class BrowserTests
     <Fact>
     Public Sub GoRefusesAnAddressThatIsNoUrl()
         Ui.Run(Sub()
-                   Dim browser = Ui.Forms.Form2
-                   browser.Show()
+                   Ui.Forms.SplashScreen1.BrowserToolStripMenuItem.PerformClick()
+                   Dim browser = Ui.OpenForm(Of GTALauncher.Form2)()
                    browser.browserAddressTextBox.Text = "no address"
                    Using dialogs As New Dialogs()
                        browser.browserGoButton.PerformClick()
@@ -25,8 +25,8 @@ Public Class BrowserTests
     <Fact>
     Public Sub TheStatusLineAndAddressFollowTheBrowser()
         Ui.Run(Sub()
-                   Dim browser = Ui.Forms.Form2
-                   browser.Show()
+                   Ui.Forms.SplashScreen1.BrowserToolStripMenuItem.PerformClick()
+                   Dim browser = Ui.OpenForm(Of GTALauncher.Form2)()
                    Dim raise = Sub(name As String, args As EventArgs) browser.webBrowser1.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(browser.webBrowser1, {args})
                    raise("OnNavigating", New WebBrowserNavigatingEventArgs(New Uri("http://gta.example/"), ""))
                    Assert.Equal("Navigating...", browser.browserStatusLabel.Text)

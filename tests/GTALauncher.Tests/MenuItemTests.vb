@@ -45,7 +45,7 @@ Public Class MenuItemTests
     End Sub
 
     <Fact>
-    Public Sub SearchableCalendarSelectsATypedDateAndRefusesText()
+    Public Sub TheCalendarsOpenAndTheSearchableOneSelectsATypedDate()
         Ui.Run(Sub()
                    Ui.Forms.SplashScreen1.SearchableCalendarToolStripMenuItem.PerformClick()
                    Dim calendar = Ui.OpenForm(Of GTALauncher.Form6)()
@@ -58,6 +58,8 @@ Public Class MenuItemTests
                        Assert.Single(dialogs.Messages)
                    End Using
                    Assert.Equal(New Date(2007, 3, 14), calendar.MonthCalendar1.SelectionStart)
+                   Ui.Forms.SplashScreen1.MicroCalendarToolStripMenuItem1.PerformClick()
+                   Assert.NotNull(Ui.OpenForm(Of GTALauncher.Form9)())
                End Sub)
     End Sub
 

@@ -3,14 +3,14 @@ Public Class MenuTests
     Public Sub MenusStoresTheBoxesAndShowsOrHidesTheItems()
         Ui.Run(Sub()
                    Dim menu = Ui.Forms.SplashScreen1
-                   Ui.Forms.menusettings.Show()
+                   menu.MenusToolStripMenuItem.PerformClick()
                    Ui.Forms.menusettings.CheckBox7.Checked = False
                    Ui.Forms.menusettings.OK_Button.PerformClick()
                    Assert.False(Ui.Settings.extras)
                    Assert.False(menu.ExtrasToolStripMenuItem.Available)
                    Assert.True(menu.HelpToolStripMenuItem.Available)
 
-                   Ui.Forms.menusettings.Show()
+                   menu.MenusToolStripMenuItem.PerformClick()
                    Assert.False(Ui.Forms.menusettings.CheckBox7.Checked)
                    Ui.Forms.menusettings.CheckBox14.Checked = True
                    Ui.Forms.menusettings.OK_Button.PerformClick()

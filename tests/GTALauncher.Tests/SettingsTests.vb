@@ -2,14 +2,14 @@ Public Class SettingsTests
     <Fact>
     Public Sub ApplicationSettingsStoresTheGamePathsAndCancelStoresNothing()
         Ui.Run(Sub()
-                   Ui.Forms.Configure_Screen.Show()
+                   Ui.Forms.SplashScreen1.SettingsToolStripMenuItem.PerformClick()
                    Ui.Forms.Configure_Screen.TextBox1.Text = "/games/gta3.exe"
                    Ui.Forms.Configure_Screen.TextBox2.Text = "/games/gta-vc.exe"
                    Ui.Forms.Configure_Screen.TextBox3.Text = "/games/gta_sa.exe"
                    Ui.Forms.Configure_Screen.OK_Button.PerformClick()
                    Assert.Equal({"/games/gta3.exe", "/games/gta-vc.exe", "/games/gta_sa.exe"}, {Ui.Settings.gta3exelocation, Ui.Settings.gtavcexeloc, Ui.Settings.gtasaexeloc})
 
-                   Ui.Forms.Configure_Screen.Show()
+                   Ui.Forms.SplashScreen1.SettingsToolStripMenuItem.PerformClick()
                    Assert.Equal("/games/gta-vc.exe", Ui.Forms.Configure_Screen.TextBox2.Text)
                    Ui.Forms.Configure_Screen.TextBox2.Text = "/elsewhere/gta-vc.exe"
                    Ui.Forms.Configure_Screen.Cancel_Button.PerformClick()
@@ -21,7 +21,7 @@ Public Class SettingsTests
     Public Sub MultiLaunchStoresTheProgramsAndRenamesTheItems()
         Ui.Run(Sub()
                    Dim menu = Ui.Forms.SplashScreen1
-                   Ui.Forms.multilaunch.Show()
+                   menu.ToolStripMenuItem1.PerformClick()
                    Ui.Forms.multilaunch.TextBox1.Text = "/tools/one.exe"
                    Ui.Forms.multilaunch.TextBox4.Text = "/tools/four.exe"
                    Ui.Forms.multilaunch.TextBox5.Text = "Editor"

@@ -2,9 +2,9 @@ Public Class WizardTests
     <Fact>
     Public Sub ApplyWritesTheStartupFileShowsTheIconAndEnablesNext()
         Ui.Run(Sub()
-                   Dim wizard = Ui.Forms.Dialog9
-                   wizard.Show()
-                   Ui.Forms.SplashScreen1.NotifyIcon1.Visible = False
+                   Ui.Forms.SplashScreen1.ConfigurationWizardToolStripMenuItem.PerformClick()
+                   Dim wizard = Ui.OpenForm(Of GTALauncher.Dialog9)()
+                   Assert.False(Ui.Forms.SplashScreen1.NotifyIcon1.Visible)
                    Assert.False(wizard.Cancel_Button.Enabled)
                    Ui.Settings.links = False
                    wizard.OK_Button.PerformClick()
