@@ -11,9 +11,7 @@ Public Class MainMenuTests
                    Assert.False(splash.NotifyIcon1.Visible)
                End Sub)
         Ui.Run(Sub()
-                   IO.Directory.CreateDirectory("C:/GTALauncher/config/startup")
-                   IO.File.WriteAllText("C:/GTALauncher/config/startup/startup-config.gtal", "")
-                   Process.Start("cp", "C:/GTALauncher/config/startup/startup-config.gtal 'C:\GTALauncher\config\startup\startup-config.gtal'").WaitForExit()
+                   Ui.PlaceUnderItsVeryName("C:\GTALauncher\config\startup\startup-config.gtal")
                    Ui.Settings.help = False
                    Dim splash = Ui.Forms.SplashScreen1
                    splash.Show()

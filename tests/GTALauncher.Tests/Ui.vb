@@ -99,6 +99,7 @@ Public Class Dialogs
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As Queue(Of String)
     Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly answered As New HashSet(Of Form)
     Private WithEvents Timer1 As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New(ParamArray answers() As String)
@@ -109,8 +110,7 @@ Public Class Dialogs
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         For Each open In Application.OpenForms.Cast(Of Form).ToList()
             ' A dialog is answered on the tick after the one that first sees it, once it is up.
-            If open.InvokeRequired OrElse Not open.Modal OrElse seen.Add(open) OrElse open.Tag Is Me Then Continue For
-            open.Tag = Me
+            If open.InvokeRequired OrElse Not open.Modal OrElse seen.Add(open) OrElse Not answered.Add(open) Then Continue For
             Dim text = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim box = open.Controls.OfType(Of TextBox).FirstOrDefault()
             If text IsNot Nothing Then
