@@ -326,6 +326,7 @@ Partial Class Form2
         Me.Controls.Add(Me.webBrowser1)
         Me.Controls.Add(Me.simpleBrowserToolStrip)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Name = "Form2"
         Me.Text = "GTA Browser"
         Me.simpleBrowserToolStrip.ResumeLayout(False)

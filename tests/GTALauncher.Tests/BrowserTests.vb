@@ -23,6 +23,21 @@ Public Class BrowserTests
     End Sub
 
     <Fact>
+    Public Sub EnterInTheAddressBoxGoes()
+        Ui.Run(Sub()
+                   Ui.Forms.SplashScreen1.BrowserToolStripMenuItem.PerformClick()
+                   Dim browser = Ui.OpenForm(Of GTALauncher.Form2)()
+                   browser.browserAddressTextBox.Text = "no address"
+                   Dim box = browser.browserAddressTextBox.TextBox
+                   Dim enter = Message.Create(box.Handle, &H102, New IntPtr(13), IntPtr.Zero)
+                   Using dialogs As New Dialogs()
+                       box.GetType().GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {enter})
+                       Assert.Equal({"Invalid Url."}, dialogs.Messages)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheStatusLineAndAddressFollowTheBrowser()
         Ui.Run(Sub()
                    Ui.Forms.SplashScreen1.BrowserToolStripMenuItem.PerformClick()
