@@ -380,8 +380,12 @@ Partial Public NotInheritable Class SplashScreen1
         If My.Settings.password = Nothing Then
             RemovePasswordToolStripMenuItem.Visible = False
         Else
-            LoginForm1.Show()
-            NotifyIcon1.Visible = False
+            ' The login is asked once a run: a closed login form leaves m_LoginForm1 set, so a
+            ' later repaint does not ask again.
+            If My.Forms.m_LoginForm1 Is Nothing Then
+                LoginForm1.Show()
+                NotifyIcon1.Visible = False
+            End If
             RemovePasswordToolStripMenuItem.Visible = True
         End If
         Dim ExistenceFileCheck As Boolean

@@ -203,8 +203,8 @@ Public Class newfileswap
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
         ' The dialog is modal and owned by this form, so the form stays blocked until the dialog
-        ' closes.
-        ofd.ShowDialog(Me)
+        ' closes. Cancel leaves the box as it was.
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -222,7 +222,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -237,7 +237,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -252,7 +252,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -267,7 +267,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -282,7 +282,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -297,7 +297,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -312,7 +312,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -327,7 +327,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 
@@ -342,7 +342,7 @@ Public Class newfileswap
         ofd.Filter = "main.scm|*.scm"
         ofd.CheckFileExists = True
         ofd.Title = "Find your mod's main.scm..."
-        ofd.ShowDialog(Me)
+        If ofd.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
         Catch ex As Exception
 

@@ -310,9 +310,8 @@ Public Class sawindowmode
         OpenFileDialog1.Filter = "gta_sa.exe|*.exe"
         OpenFileDialog1.CheckFileExists = True
         OpenFileDialog1.Title = "Find your GTA Vice City's exe"
-        ' The dialog result is not checked. On Cancel, FileName stays empty, so the text box is
-        ' cleared and Apply is disabled.
-        OpenFileDialog1.ShowDialog(Me)
+        ' On Cancel the text box keeps its path.
+        If OpenFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Try
 

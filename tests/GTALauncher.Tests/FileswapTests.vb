@@ -43,6 +43,11 @@ Public Class FileswapTests
                    Dim menu = Ui.Forms.SplashScreen1
                    menu.NewFileswapToolStripMenuItem.PerformClick()
                    Dim swaps = Ui.OpenForm(Of GTALauncher.newfileswap)()
+                   swaps.scm1.Text = "/mods/old/main.scm"
+                   Using dialogs As New Dialogs(New String() {Nothing})
+                       swaps.Button1.PerformClick()
+                   End Using
+                   Assert.Equal("/mods/old/main.scm", swaps.scm1.Text)
                    For slot = 1 To 10
                        swaps.Controls.Find("scm" & slot, True)(0).Text = "/mods/" & slot & "/main.scm"
                        swaps.Controls.Find("name" & slot, True)(0).Text = "Mod " & slot

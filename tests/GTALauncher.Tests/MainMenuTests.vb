@@ -22,11 +22,18 @@ Public Class MainMenuTests
                    Assert.False(splash.HelpToolStripMenuItem.Available)
                End Sub)
         Ui.Run(Sub()
+                   Ui.PlaceUnderItsVeryName("C:\GTALauncher\config\startup\startup-config.gtal")
                    Ui.Settings.password = "secret"
                    Ui.Forms.SplashScreen1.Show()
                    Ui.WaitFor(Function() Ui.OpenForm(Of GTALauncher.LoginForm1)() IsNot Nothing)
                    Assert.NotNull(Ui.OpenForm(Of GTALauncher.LoginForm1)())
                    Assert.False(Ui.Forms.SplashScreen1.NotifyIcon1.Visible)
+                   Ui.Forms.LoginForm1.PasswordTextBox.Text = "secret"
+                   Ui.Forms.LoginForm1.OK.PerformClick()
+                   Ui.Forms.SplashScreen1.MakeViewableToolStripMenuItem.PerformClick()
+                   Ui.Forms.SplashScreen1.MainLayoutPanel.Refresh()
+                   Assert.Null(Ui.OpenForm(Of GTALauncher.LoginForm1)())
+                   Assert.True(Ui.Forms.SplashScreen1.NotifyIcon1.Visible)
                End Sub)
     End Sub
 

@@ -39,6 +39,10 @@ Public Class SettingsTests
                    menu.ToolStripMenuItem2.PerformClick()
                    Dim settings = Ui.OpenForm(Of GTALauncher.sawindowmode)()
                    settings.TextBox4.Text = "/games/sa/window-mode.exe"
+                   Using dialogs As New Dialogs(New String() {Nothing})
+                       settings.Button8.PerformClick()
+                   End Using
+                   Assert.Equal("/games/sa/window-mode.exe", settings.TextBox4.Text)
                    settings.OK_Button.PerformClick()
                    Assert.Equal("/games/sa/window-mode.exe", Ui.Settings.sawindowmode_exe_loc)
                    Assert.True(menu.LaunchSanAndreasWindowModeToolStripMenuItem.Available)

@@ -30,6 +30,8 @@ Friend Module Ui
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
+                                         ' A tray icon shown again after it was hidden outlives its form under Mono, so it is hidden first.
+                                         If Forms.m_SplashScreen1 IsNot Nothing Then Forms.m_SplashScreen1.NotifyIcon1.Visible = False
                                          For Each open In Application.OpenForms.Cast(Of Form).ToList()
                                              If Not open.InvokeRequired Then open.Dispose()
                                          Next
@@ -120,8 +122,13 @@ Public Class Dialogs
                 box.Text = answers.Dequeue()
                 open.DialogResult = DialogResult.OK
             ElseIf open.GetType().Name = "DialogForm" Then
-                ' A file dialog: the answer goes into its file name box.
-                open.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = answers.Dequeue()
+                ' A file dialog: the answer goes into its file name box; Nothing cancels it.
+                Dim answer = answers.Dequeue()
+                If answer Is Nothing Then
+                    open.Controls.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
+                    Continue For
+                End If
+                open.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = answer
                 open.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
             End If
         Next
