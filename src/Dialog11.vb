@@ -143,9 +143,9 @@ Public Class Dialog11
 
         End If
         If My.Settings.separator3 = True Then
-            My.Forms.SplashScreen1.ConfigureToolStripMenuItem.Visible = True
+            My.Forms.SplashScreen1.ToolStripSeparator2.Visible = True
         Else
-            My.Forms.SplashScreen1.ConfigureToolStripMenuItem.Visible = False
+            My.Forms.SplashScreen1.ToolStripSeparator2.Visible = False
         End If
         If My.Settings.configure = True Then
             My.Forms.SplashScreen1.ConfigureToolStripMenuItem.Visible = True

@@ -158,10 +158,10 @@ Public Class Dialog9
 
         End If
         If My.Settings.separator3 = True Then
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = True
+            SplashScreen1.ToolStripSeparator2.Visible = True
 
         Else
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = False
+            SplashScreen1.ToolStripSeparator2.Visible = False
 
         End If
         If My.Settings.configure = True Then

@@ -20,8 +20,8 @@ Public Class Form4
         Me.currentDirTextBox.Text = _
             CStr(My.Computer.FileSystem.Drives.Count)
 
-        'Show the local time with a format of Month/Day/Year hour:minutes
-        Me.clockLabel.Text = My.Computer.Clock.LocalTime.ToString("MM/dd/yyyy hh:mm")
+        'Show the local time with a format of Month/Day/Year hour:minutes AM/PM
+        Me.clockLabel.Text = My.Computer.Clock.LocalTime.ToString("MM/dd/yyyy hh:mm tt")
         ' Make the label green
         Me.clockLabel.ForeColor = Color.Green
 
@@ -129,9 +129,9 @@ Public Class Form4
         Me.currentDirTextBox.Text = _
             CStr(My.Computer.FileSystem.Drives.Count)
 
-        ' "hh" is the 12-hour clock with no AM/PM marker, so 14:05 shows as 02:05. The "/" is
-        ' replaced by the current culture's date separator.
-        Me.clockLabel.Text = My.Computer.Clock.LocalTime.ToString("MM/dd/yyyy hh:mm")
+        ' "hh" is the 12-hour clock, so "tt" adds the AM/PM marker: 14:05 shows as 02:05 PM. The
+        ' "/" is replaced by the current culture's date separator.
+        Me.clockLabel.Text = My.Computer.Clock.LocalTime.ToString("MM/dd/yyyy hh:mm tt")
         Me.clockLabel.ForeColor = Color.Green
         Me.user.Text = My.User.Name
 
@@ -227,8 +227,8 @@ Public Class Form4
         Me.currentDirTextBox.Text = _
             CStr(My.Computer.FileSystem.Drives.Count)
 
-        'Show the local time with a format of Month/Day/Year hour:minutes
-        Me.clockLabel.Text = My.Computer.Clock.LocalTime.ToString("MM/dd/yyyy hh:mm")
+        'Show the local time with a format of Month/Day/Year hour:minutes AM/PM
+        Me.clockLabel.Text = My.Computer.Clock.LocalTime.ToString("MM/dd/yyyy hh:mm tt")
         ' Make the label green
         Me.clockLabel.ForeColor = Color.Green
 

@@ -81,9 +81,9 @@ Partial NotInheritable Class SplashScreen1
         End If
 
         If My.Settings.separator3 = True Then
-            ConfigureToolStripMenuItem.Visible = True
+            ToolStripSeparator2.Visible = True
         Else
-            ConfigureToolStripMenuItem.Visible = False
+            ToolStripSeparator2.Visible = False
         End If
 
         If My.Settings.configure = True Then

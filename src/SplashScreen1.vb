@@ -309,12 +309,11 @@ Partial Public NotInheritable Class SplashScreen1
         Else
             HelpToolStripMenuItem.Visible = False
         End If
-        ' ConfigureToolStripMenuItem is set here and again by the configure check just below.
-        ' Because that later check runs second, its result is what stays.
+        ' separator3 is the separator above Configure.
         If My.Settings.separator3 = True Then
-            ConfigureToolStripMenuItem.Visible = True
+            ToolStripSeparator2.Visible = True
         Else
-            ConfigureToolStripMenuItem.Visible = False
+            ToolStripSeparator2.Visible = False
         End If
         If My.Settings.configure = True Then
             ConfigureToolStripMenuItem.Visible = True

@@ -108,9 +108,9 @@ Public Class newfileswap
             SplashScreen1.HelpToolStripMenuItem.Visible = False
         End If
         If My.Settings.separator3 = True Then
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = True
+            SplashScreen1.ToolStripSeparator2.Visible = True
         Else
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = False
+            SplashScreen1.ToolStripSeparator2.Visible = False
         End If
         If My.Settings.configure = True Then
             SplashScreen1.ConfigureToolStripMenuItem.Visible = True

@@ -6,6 +6,8 @@ Public Class passwordprotection
         Else
             ApplyChanges()
             RefreshGTAL()
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+            Me.Close()
         End If
     End Sub
 
@@ -106,9 +108,9 @@ Public Class passwordprotection
             SplashScreen1.HelpToolStripMenuItem.Visible = False
         End If
         If My.Settings.separator3 Then
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = True
+            SplashScreen1.ToolStripSeparator2.Visible = True
         Else
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = False
+            SplashScreen1.ToolStripSeparator2.Visible = False
         End If
         If My.Settings.configure Then
             SplashScreen1.ConfigureToolStripMenuItem.Visible = True

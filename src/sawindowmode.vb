@@ -19,9 +19,11 @@ Public Class sawindowmode
 
         Else
             My.Settings.sawindowmode_exe_loc = TextBox4.Text
-            ' Only a non-empty path switches the entry on. Clearing the box never switches it off;
-            ' only CheckBox2 does.
-            My.Settings.sawmbutton_enabled = True
+            ' Only a non-empty path with Enable ticked switches the entry on. Clearing the box
+            ' never switches it off; only CheckBox2 does.
+            If CheckBox1.Checked = True Then
+                My.Settings.sawmbutton_enabled = True
+            End If
         End If
         My.Settings.Save()
 
@@ -211,11 +213,11 @@ Public Class sawindowmode
 
         If My.Settings.separator3 = True Then
 
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = True
+            SplashScreen1.ToolStripSeparator2.Visible = True
 
         Else
 
-            SplashScreen1.ConfigureToolStripMenuItem.Visible = False
+            SplashScreen1.ToolStripSeparator2.Visible = False
 
         End If
 

@@ -43,6 +43,7 @@ Public Class SettingsTests
                        settings.Button8.PerformClick()
                    End Using
                    Assert.Equal("/games/sa/window-mode.exe", settings.TextBox4.Text)
+                   settings.CheckBox1.Checked = True
                    settings.OK_Button.PerformClick()
                    Assert.Equal("/games/sa/window-mode.exe", Ui.Settings.sawindowmode_exe_loc)
                    Assert.True(menu.LaunchSanAndreasWindowModeToolStripMenuItem.Available)
