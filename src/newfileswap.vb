@@ -42,6 +42,32 @@ Public Class newfileswap
     End Sub
 
     ''' <summary>
+    ''' The boxes open with the stored slots, so saving one slot keeps the other nine.
+    ''' </summary>
+    Private Sub newfileswap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        scm1.Text = My.Settings.fileswap1
+        scm2.Text = My.Settings.fileswap2
+        scm3.Text = My.Settings.fileswap3
+        scm4.Text = My.Settings.fileswap4
+        scm5.Text = My.Settings.fileswap5
+        scm6.Text = My.Settings.fileswap6
+        scm7.Text = My.Settings.fileswap7
+        scm8.Text = My.Settings.fileswap8
+        scm9.Text = My.Settings.fileswap9
+        scm10.Text = My.Settings.fileswap10
+        name1.Text = My.Settings.fileswapname1
+        name2.Text = My.Settings.fileswapname2
+        name3.Text = My.Settings.fileswapname3
+        name4.Text = My.Settings.fileswapname4
+        name5.Text = My.Settings.fileswapname5
+        name6.Text = My.Settings.fileswapname6
+        name7.Text = My.Settings.fileswapname7
+        name8.Text = My.Settings.fileswapname8
+        name9.Text = My.Settings.fileswapname9
+        name10.Text = My.Settings.fileswapname10
+    End Sub
+
+    ''' <summary>
     ''' Every menu item is set both ways, visible or hidden, so the menu matches the current
     ''' settings whatever state it was in before. The items belong to the SplashScreen1 form, so
     ''' that form has to expose them to this one.

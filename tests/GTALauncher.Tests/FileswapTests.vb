@@ -40,10 +40,10 @@ Public Class FileswapTests
     <Fact>
     Public Sub AddNewFileswapStoresTheSlotsAndRenamesTheItems()
         Ui.Run(Sub()
+                   Ui.Settings.fileswap1 = "/mods/old/main.scm"
                    Dim menu = Ui.Forms.SplashScreen1
                    menu.NewFileswapToolStripMenuItem.PerformClick()
                    Dim swaps = Ui.OpenForm(Of GTALauncher.newfileswap)()
-                   swaps.scm1.Text = "/mods/old/main.scm"
                    Using dialogs As New Dialogs(New String() {Nothing})
                        swaps.Button1.PerformClick()
                    End Using
