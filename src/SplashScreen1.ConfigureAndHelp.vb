@@ -169,10 +169,9 @@ Partial NotInheritable Class SplashScreen1
     ''' so it must name an executable.
     ''' </summary>
     Private Sub LaunchSanAndreasWindowModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LaunchSanAndreasWindowModeToolStripMenuItem.Click
-        Dim a As Integer
-        ' Style 1 opens the program in a normal window with focus. Shell returns the new process
-        ' ID, and it throws if the file cannot be found.
-        a = Shell(My.Settings.sawindowmode_exe_loc, 1)
+        ' NormalFocus opens the program in a normal window with focus. Shell throws if the file
+        ' cannot be found.
+        Shell(My.Settings.sawindowmode_exe_loc, AppWinStyle.NormalFocus)
     End Sub
 
     ''' <summary>
@@ -180,18 +179,15 @@ Partial NotInheritable Class SplashScreen1
     ''' launcher's files sit in that folder.
     ''' </summary>
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
-        Dim a As Integer
-        a = Shell("C:\GTALauncher\trainers\gta3\Ultimate Trainer 3.5.exe", 1)
+        Shell("C:\GTALauncher\trainers\gta3\Ultimate Trainer 3.5.exe", AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
-        Dim a As Integer
-        a = Shell("C:\GTALauncher\trainers\gtavc\GTA Vice ultimate Trainer.exe", 1)
+        Shell("C:\GTALauncher\trainers\gtavc\GTA Vice ultimate Trainer.exe", AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
-        Dim a As Integer
-        a = Shell("C:\GTALauncher\trainers\gtasa\GTA-SA +113 Trainer.exe", 1)
+        Shell("C:\GTALauncher\trainers\gtasa\GTA-SA +113 Trainer.exe", AppWinStyle.NormalFocus)
     End Sub
 
     ''' <summary>
