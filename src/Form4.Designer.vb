@@ -41,15 +41,15 @@ Partial Class Form4
         Me.Label13 = New System.Windows.Forms.Label
         Me.Label14 = New System.Windows.Forms.Label
         Me.prim = New System.Windows.Forms.Label
-        Me.divname = New System.Windows.Forms.Label
+        Me.devicename = New System.Windows.Forms.Label
         Me.Label22 = New System.Windows.Forms.Label
-        Me.nopics = New System.Windows.Forms.Label
+        Me.bitsperpixel = New System.Windows.Forms.Label
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.Label5 = New System.Windows.Forms.Label
         Me.network = New System.Windows.Forms.Label
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Label18 = New System.Windows.Forms.Label
-        Me.mousebuttonspawned = New System.Windows.Forms.Label
+        Me.mousebuttonsswapped = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.scrollock = New System.Windows.Forms.Label
         Me.shiftdown = New System.Windows.Forms.Label
@@ -67,7 +67,7 @@ Partial Class Form4
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
-        Me.currentDirTextBox = New System.Windows.Forms.Label
+        Me.driveCountLabel = New System.Windows.Forms.Label
         Me.clockLabel = New System.Windows.Forms.Label
         Me.computerNameLabel = New System.Windows.Forms.Label
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
@@ -260,9 +260,9 @@ Partial Class Form4
         Me.GroupBox5.Controls.Add(Me.Label13)
         Me.GroupBox5.Controls.Add(Me.Label14)
         Me.GroupBox5.Controls.Add(Me.prim)
-        Me.GroupBox5.Controls.Add(Me.divname)
+        Me.GroupBox5.Controls.Add(Me.devicename)
         Me.GroupBox5.Controls.Add(Me.Label22)
-        Me.GroupBox5.Controls.Add(Me.nopics)
+        Me.GroupBox5.Controls.Add(Me.bitsperpixel)
         Me.GroupBox5.Location = New System.Drawing.Point(221, 6)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(162, 89)
@@ -297,14 +297,14 @@ Partial Class Form4
         Me.prim.TabIndex = 7
         Me.prim.Text = "Label2"
         '
-        'divname
+        'devicename
         '
-        Me.divname.AutoSize = True
-        Me.divname.Location = New System.Drawing.Point(89, 43)
-        Me.divname.Name = "divname"
-        Me.divname.Size = New System.Drawing.Size(39, 13)
-        Me.divname.TabIndex = 6
-        Me.divname.Text = "Label2"
+        Me.devicename.AutoSize = True
+        Me.devicename.Location = New System.Drawing.Point(89, 43)
+        Me.devicename.Name = "devicename"
+        Me.devicename.Size = New System.Drawing.Size(39, 13)
+        Me.devicename.TabIndex = 6
+        Me.devicename.Text = "Label2"
         '
         'Label22
         '
@@ -315,14 +315,14 @@ Partial Class Form4
         Me.Label22.TabIndex = 5
         Me.Label22.Text = "Bits Per Pixel"
         '
-        'nopics
+        'bitsperpixel
         '
-        Me.nopics.AutoSize = True
-        Me.nopics.Location = New System.Drawing.Point(85, 30)
-        Me.nopics.Name = "nopics"
-        Me.nopics.Size = New System.Drawing.Size(39, 13)
-        Me.nopics.TabIndex = 2
-        Me.nopics.Text = "Label2"
+        Me.bitsperpixel.AutoSize = True
+        Me.bitsperpixel.Location = New System.Drawing.Point(85, 30)
+        Me.bitsperpixel.Name = "bitsperpixel"
+        Me.bitsperpixel.Size = New System.Drawing.Size(39, 13)
+        Me.bitsperpixel.TabIndex = 2
+        Me.bitsperpixel.Text = "Label2"
         '
         'GroupBox4
         '
@@ -356,7 +356,7 @@ Partial Class Form4
         'GroupBox3
         '
         Me.GroupBox3.Controls.Add(Me.Label18)
-        Me.GroupBox3.Controls.Add(Me.mousebuttonspawned)
+        Me.GroupBox3.Controls.Add(Me.mousebuttonsswapped)
         Me.GroupBox3.Location = New System.Drawing.Point(389, 6)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(197, 56)
@@ -373,14 +373,14 @@ Partial Class Form4
         Me.Label18.TabIndex = 5
         Me.Label18.Text = "Mouse Buttons Spawed"
         '
-        'mousebuttonspawned
+        'mousebuttonsswapped
         '
-        Me.mousebuttonspawned.AutoSize = True
-        Me.mousebuttonspawned.Location = New System.Drawing.Point(138, 25)
-        Me.mousebuttonspawned.Name = "mousebuttonspawned"
-        Me.mousebuttonspawned.Size = New System.Drawing.Size(39, 13)
-        Me.mousebuttonspawned.TabIndex = 2
-        Me.mousebuttonspawned.Text = "Label2"
+        Me.mousebuttonsswapped.AutoSize = True
+        Me.mousebuttonsswapped.Location = New System.Drawing.Point(138, 25)
+        Me.mousebuttonsswapped.Name = "mousebuttonsswapped"
+        Me.mousebuttonsswapped.Size = New System.Drawing.Size(39, 13)
+        Me.mousebuttonsswapped.TabIndex = 2
+        Me.mousebuttonsswapped.Text = "Label2"
         '
         'GroupBox2
         '
@@ -516,7 +516,7 @@ Partial Class Form4
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Controls.Add(Me.Label4)
         Me.GroupBox1.Controls.Add(Me.Label3)
-        Me.GroupBox1.Controls.Add(Me.currentDirTextBox)
+        Me.GroupBox1.Controls.Add(Me.driveCountLabel)
         Me.GroupBox1.Controls.Add(Me.clockLabel)
         Me.GroupBox1.Controls.Add(Me.computerNameLabel)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 6)
@@ -553,14 +553,14 @@ Partial Class Form4
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "Computers Name"
         '
-        'currentDirTextBox
+        'driveCountLabel
         '
-        Me.currentDirTextBox.AutoSize = True
-        Me.currentDirTextBox.Location = New System.Drawing.Point(110, 45)
-        Me.currentDirTextBox.Name = "currentDirTextBox"
-        Me.currentDirTextBox.Size = New System.Drawing.Size(85, 13)
-        Me.currentDirTextBox.TabIndex = 4
-        Me.currentDirTextBox.Text = "Current Location"
+        Me.driveCountLabel.AutoSize = True
+        Me.driveCountLabel.Location = New System.Drawing.Point(110, 45)
+        Me.driveCountLabel.Name = "driveCountLabel"
+        Me.driveCountLabel.Size = New System.Drawing.Size(85, 13)
+        Me.driveCountLabel.TabIndex = 4
+        Me.driveCountLabel.Text = "Current Location"
         '
         'clockLabel
         '
@@ -681,15 +681,15 @@ Partial Class Form4
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents prim As System.Windows.Forms.Label
-    Friend WithEvents divname As System.Windows.Forms.Label
+    Friend WithEvents devicename As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents nopics As System.Windows.Forms.Label
+    Friend WithEvents bitsperpixel As System.Windows.Forms.Label
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents network As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents mousebuttonspawned As System.Windows.Forms.Label
+    Friend WithEvents mousebuttonsswapped As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents scrollock As System.Windows.Forms.Label
     Friend WithEvents shiftdown As System.Windows.Forms.Label
@@ -707,7 +707,7 @@ Partial Class Form4
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents currentDirTextBox As System.Windows.Forms.Label
+    Friend WithEvents driveCountLabel As System.Windows.Forms.Label
     Friend WithEvents clockLabel As System.Windows.Forms.Label
     Friend WithEvents computerNameLabel As System.Windows.Forms.Label
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip

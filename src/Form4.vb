@@ -6,8 +6,8 @@ Public Class Form4
     ''' Refresh menu item repeat the same steps, so a change to one field has to be made in all
     ''' three places.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        'Set title to include time that form1 loaded
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Set title to include time that the form loaded
         Me.Text = "Techno YourSystem - " & CStr(DateTime.Now)
 
         ' show Computer name.
@@ -17,7 +17,7 @@ Public Class Form4
 
 
         ' Show number of drives in the collection of drives (from FileSystem property)
-        Me.currentDirTextBox.Text = _
+        Me.driveCountLabel.Text = _
             CStr(My.Computer.FileSystem.Drives.Count)
 
         'Show the local time with a format of Month/Day/Year hour:minutes AM/PM
@@ -60,18 +60,18 @@ Public Class Form4
         Me.shiftdown.Text = My.Computer.Keyboard.ShiftKeyDown
         If Me.shiftdown.Text = "True" Then Me.shiftdown.ForeColor = Color.Green
         If Me.shiftdown.Text = "False" Then Me.shiftdown.ForeColor = Color.Red
-        Me.mousebuttonspawned.Text = My.Computer.Mouse.ButtonsSwapped
-        If Me.mousebuttonspawned.Text = "True" Then Me.mousebuttonspawned.ForeColor = Color.Green
-        If Me.mousebuttonspawned.Text = "False" Then Me.mousebuttonspawned.ForeColor = Color.Red
+        Me.mousebuttonsswapped.Text = My.Computer.Mouse.ButtonsSwapped
+        If Me.mousebuttonsswapped.Text = "True" Then Me.mousebuttonsswapped.ForeColor = Color.Green
+        If Me.mousebuttonsswapped.Text = "False" Then Me.mousebuttonsswapped.ForeColor = Color.Red
         ' This is True when any network connection is up. It does not test internet reach.
         Me.network.Text = My.Computer.Network.IsAvailable
         If Me.network.Text = "True" Then Me.network.ForeColor = Color.Green
         If Me.network.Text = "False" Then Me.network.ForeColor = Color.Red
         ' BitsPerPixel is an Integer, and it is converted to text the same way as the flags.
-        Me.nopics.Text = My.Computer.Screen.BitsPerPixel
-        Me.nopics.ForeColor = Color.Green
-        Me.divname.Text = My.Computer.Screen.DeviceName
-        Me.divname.ForeColor = Color.Green
+        Me.bitsperpixel.Text = My.Computer.Screen.BitsPerPixel
+        Me.bitsperpixel.ForeColor = Color.Green
+        Me.devicename.Text = My.Computer.Screen.DeviceName
+        Me.devicename.ForeColor = Color.Green
         ' My.Computer.Screen is the primary display, so this reads True.
         Me.prim.Text = My.Computer.Screen.Primary
         If Me.prim.Text = "True" Then Me.prim.ForeColor = Color.Green
@@ -118,7 +118,7 @@ Public Class Form4
     ''' This repeats the load steps so the values, including the time in the title and status strip,
     ''' are taken again.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refreshinfo.Click
+    Private Sub Refreshinfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refreshinfo.Click
 
         Me.Text = "Techno YourSystem - " & CStr(DateTime.Now)
         Me.computerNameLabel.Text = My.Computer.Name
@@ -126,7 +126,7 @@ Public Class Form4
         Me.computerNameLabel.ForeColor = Color.Green
 
 
-        Me.currentDirTextBox.Text = _
+        Me.driveCountLabel.Text = _
             CStr(My.Computer.FileSystem.Drives.Count)
 
         ' "hh" is the 12-hour clock, so "tt" adds the AM/PM marker: 14:05 shows as 02:05 PM. The
@@ -159,16 +159,16 @@ Public Class Form4
         Me.shiftdown.Text = My.Computer.Keyboard.ShiftKeyDown
         If Me.shiftdown.Text = "True" Then Me.shiftdown.ForeColor = Color.Green
         If Me.shiftdown.Text = "False" Then Me.shiftdown.ForeColor = Color.Red
-        Me.mousebuttonspawned.Text = My.Computer.Mouse.ButtonsSwapped
-        If Me.mousebuttonspawned.Text = "True" Then Me.mousebuttonspawned.ForeColor = Color.Green
-        If Me.mousebuttonspawned.Text = "False" Then Me.mousebuttonspawned.ForeColor = Color.Red
+        Me.mousebuttonsswapped.Text = My.Computer.Mouse.ButtonsSwapped
+        If Me.mousebuttonsswapped.Text = "True" Then Me.mousebuttonsswapped.ForeColor = Color.Green
+        If Me.mousebuttonsswapped.Text = "False" Then Me.mousebuttonsswapped.ForeColor = Color.Red
         Me.network.Text = My.Computer.Network.IsAvailable
         If Me.network.Text = "True" Then Me.network.ForeColor = Color.Green
         If Me.network.Text = "False" Then Me.network.ForeColor = Color.Red
-        Me.nopics.Text = My.Computer.Screen.BitsPerPixel
-        Me.nopics.ForeColor = Color.Green
-        Me.divname.Text = My.Computer.Screen.DeviceName
-        Me.divname.ForeColor = Color.Green
+        Me.bitsperpixel.Text = My.Computer.Screen.BitsPerPixel
+        Me.bitsperpixel.ForeColor = Color.Green
+        Me.devicename.Text = My.Computer.Screen.DeviceName
+        Me.devicename.ForeColor = Color.Green
         Me.prim.Text = My.Computer.Screen.Primary
         If Me.prim.Text = "True" Then Me.prim.ForeColor = Color.Green
         If Me.prim.Text = "False" Then Me.prim.ForeColor = Color.Red
@@ -224,7 +224,7 @@ Public Class Form4
 
 
         ' Show number of drives in the collection of drives (from FileSystem property)
-        Me.currentDirTextBox.Text = _
+        Me.driveCountLabel.Text = _
             CStr(My.Computer.FileSystem.Drives.Count)
 
         'Show the local time with a format of Month/Day/Year hour:minutes AM/PM
@@ -260,16 +260,16 @@ Public Class Form4
         Me.shiftdown.Text = My.Computer.Keyboard.ShiftKeyDown
         If Me.shiftdown.Text = "True" Then Me.shiftdown.ForeColor = Color.Green
         If Me.shiftdown.Text = "False" Then Me.shiftdown.ForeColor = Color.Red
-        Me.mousebuttonspawned.Text = My.Computer.Mouse.ButtonsSwapped
-        If Me.mousebuttonspawned.Text = "True" Then Me.mousebuttonspawned.ForeColor = Color.Green
-        If Me.mousebuttonspawned.Text = "False" Then Me.mousebuttonspawned.ForeColor = Color.Red
+        Me.mousebuttonsswapped.Text = My.Computer.Mouse.ButtonsSwapped
+        If Me.mousebuttonsswapped.Text = "True" Then Me.mousebuttonsswapped.ForeColor = Color.Green
+        If Me.mousebuttonsswapped.Text = "False" Then Me.mousebuttonsswapped.ForeColor = Color.Red
         Me.network.Text = My.Computer.Network.IsAvailable
         If Me.network.Text = "True" Then Me.network.ForeColor = Color.Green
         If Me.network.Text = "False" Then Me.network.ForeColor = Color.Red
-        Me.nopics.Text = My.Computer.Screen.BitsPerPixel
-        Me.nopics.ForeColor = Color.Green
-        Me.divname.Text = My.Computer.Screen.DeviceName
-        Me.divname.ForeColor = Color.Green
+        Me.bitsperpixel.Text = My.Computer.Screen.BitsPerPixel
+        Me.bitsperpixel.ForeColor = Color.Green
+        Me.devicename.Text = My.Computer.Screen.DeviceName
+        Me.devicename.ForeColor = Color.Green
         Me.prim.Text = My.Computer.Screen.Primary
         If Me.prim.Text = "True" Then Me.prim.ForeColor = Color.Green
         If Me.prim.Text = "False" Then Me.prim.ForeColor = Color.Red
